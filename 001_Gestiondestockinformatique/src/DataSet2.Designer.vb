@@ -11,7 +11,7 @@ Option Explicit On
  Global.System.Xml.Serialization.XmlRootAttribute("DataSet2"),  _
  Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
  Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-Public Class DataSet2
+Partial Public Class DataSet2
     Inherits Global.System.Data.DataSet
     
     Private tablebande_commande As bande_commandeDataTable
@@ -45,6 +45,9 @@ Public Class DataSet2
             ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
             If (Not (ds.Tables("bande_commande")) Is Nothing) Then
                 MyBase.Tables.Add(New bande_commandeDataTable(ds.Tables("bande_commande")))
+            End If
+            If (Not (ds.Tables("matérial")) Is Nothing) Then
+                MyBase.Tables.Add(New matérialDataTable(ds.Tables("matérial")))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -134,6 +137,9 @@ Public Class DataSet2
             If (Not (ds.Tables("bande_commande")) Is Nothing) Then
                 MyBase.Tables.Add(New bande_commandeDataTable(ds.Tables("bande_commande")))
             End If
+            If (Not (ds.Tables("matérial")) Is Nothing) Then
+                MyBase.Tables.Add(New matérialDataTable(ds.Tables("matérial")))
+            End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
@@ -164,9 +170,13 @@ Public Class DataSet2
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tablebande_commande = CType(MyBase.Tables("bande_commande"),bande_commandeDataTable)
+        Me.tablematérial = CType(MyBase.Tables("matérial"),matérialDataTable)
         If (initTable = true) Then
             If (Not (Me.tablebande_commande) Is Nothing) Then
                 Me.tablebande_commande.InitVars
+            End If
+            If (Not (Me.tablematérial) Is Nothing) Then
+                Me.tablematérial.InitVars
             End If
         End If
     End Sub
@@ -180,6 +190,8 @@ Public Class DataSet2
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tablebande_commande = New bande_commandeDataTable()
         MyBase.Tables.Add(Me.tablebande_commande)
+        Me.tablematérial = New matérialDataTable()
+        MyBase.Tables.Add(Me.tablematérial)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
