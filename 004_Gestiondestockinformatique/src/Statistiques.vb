@@ -18,6 +18,9 @@ Public Class Statistiques
         Label3.Text = ""
         Label4.Text = ""
         Label5.Text = ""
+        ' Focus starts on the group box: a category button that took it would check itself and
+        ' load its figures before any category is chosen.
+        ActiveControl = GroupBox1
 
     End Sub
 
