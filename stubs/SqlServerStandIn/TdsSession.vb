@@ -29,7 +29,8 @@ Friend Class TdsSession
                     Case &H10
                         Login(message)
                     Case &H1
-                        Dim text = Encoding.Unicode.GetString(message, SkipHeaders(message), message.Length - SkipHeaders(message))
+                        Dim start = SkipHeaders(message)
+                        Dim text = Encoding.Unicode.GetString(message, start, message.Length - start)
                         Dim answer As New TdsResponse
                         Execute(answer, text, New List(Of KeyValuePair(Of String, Object)), False)
                         Send(answer.Bytes())
