@@ -5,6 +5,8 @@ Friend Class TdsSession
     Private Const DoneMore As Integer = &H1
     Private Const DoneError As Integer = &H2
     Private Const DoneCount As Integer = &H10
+    ' 11.0.2100, given in PRELOGIN's VERSION and in LOGINACK.
+    Private Shared ReadOnly ServerVersion As Byte() = {11, 0, 8, &H34}
 
     Private ReadOnly client As TcpClient
     Private ReadOnly stream As NetworkStream
@@ -51,7 +53,7 @@ Friend Class TdsSession
     ' VERSION, ENCRYPTION (not supported), INSTOPT and MARS (off), then their values.
     Private Function PreloginAnswer() As Byte()
         Dim options As Byte() = {0, 1, 2, 4}
-        Dim values As Byte()() = {New Byte() {11, 0, 8, &H34, 0, 0}, New Byte() {2}, New Byte() {0}, New Byte() {0}}
+        Dim values As Byte()() = {ServerVersion.Concat(New Byte() {0, 0}).ToArray(), New Byte() {2}, New Byte() {0}, New Byte() {0}}
         Dim answer As New List(Of Byte)
         Dim offset = options.Length * 5 + 1
         For i = 0 To options.Length - 1
@@ -77,7 +79,7 @@ Friend Class TdsSession
         ack.Write(CByte(1))
         ack.Write(New Byte() {&H74, 0, 0, 4})
         ack.BVarChar("SQL Server stand-in")
-        ack.Write(New Byte() {11, 0, 8, &H34})
+        ack.Write(ServerVersion)
         answer.Token(&HAD, ack)
         answer.EnvChange(4, requestedSize.ToString(), packetSize.ToString())
         answer.Done(&HFD, 0, 0, 0)
