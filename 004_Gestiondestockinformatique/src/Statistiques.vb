@@ -91,9 +91,8 @@ Public Class Statistiques
         Label5.Text = "Qté_en stocke"
 
         ds.Clear()
-        ' There is no aggregate here, so only the first dépot row is shown, and Rows(0) needs at
-        ' least one row to exist.
-        opensql("select qte_entrée ,qte_sortie,(qte_entrée-qte_sortie) [qte_en stock] from dépot ", "dépot")
+        ' Totals over every dépot row; with no row each SUM is NULL, shown as an empty box.
+        opensql("select sum(qte_entrée)[qte_entrée] ,sum(qte_sortie)[qte_sortie],sum(qte_entrée-qte_sortie) [qte_en stock] from dépot ", "dépot")
         TextBox2.Text = dt.Rows(0)("qte_entrée").ToString
         TextBox3.Text = dt.Rows(0)("qte_sortie").ToString
         TextBox4.Text = dt.Rows(0)("qte_en stock").ToString
@@ -119,9 +118,8 @@ Public Class Statistiques
         opensql("select sum(qte_commande)[nbr_matériel_commandé] from bande_commande", "bande_commande")
         TextBox3.Text = dt.Rows(0)("nbr_matériel_commandé").ToString
         ds.Clear()
-        ' COUNT of a column counts non-null values, so a requester with several vouchers is
-        ' counted once per voucher.
-        opensql("select count( ppr_commande) [demandeurs] from bande_commande ", "bande_commande")
+        ' A requester with several vouchers is counted once.
+        opensql("select count(distinct ppr_commande) [demandeurs] from bande_commande ", "bande_commande")
         TextBox4.Text = dt.Rows(0)("demandeurs").ToString
 
     End Sub

@@ -47,13 +47,16 @@ Public Class StatistiquesTests
     End Sub
 
     <Fact>
-    Public Sub StockShowsTheFirstDépot()
+    Public Sub StockTotalsEveryDépot()
         StandInDatabase.Run("DELETE FROM dépot")
-        StandInDatabase.Run("INSERT INTO dépot (num_dépot, qte_entrée, qte_sortie) VALUES (@p0, @p1, @p2)", 1, 10, 3)
-        StandInDatabase.Run("INSERT INTO dépot (num_dépot, qte_entrée, qte_sortie) VALUES (@p0, @p1, @p2)", 2, 50, 5)
         Using window = ShownWindow()
             window.RadioButton2.Checked = True
-            Assert.Equal({"10", "3", "7"}, Figures(window))
+            Assert.Equal({"", "", ""}, Figures(window))
+            StandInDatabase.Run("INSERT INTO dépot (num_dépot, qte_entrée, qte_sortie) VALUES (@p0, @p1, @p2)", 1, 10, 3)
+            StandInDatabase.Run("INSERT INTO dépot (num_dépot, qte_entrée, qte_sortie) VALUES (@p0, @p1, @p2)", 2, 50, 5)
+            window.RadioButton2.Checked = False
+            window.RadioButton2.Checked = True
+            Assert.Equal({"60", "8", "52"}, Figures(window))
             Assert.False(window.ComboBox1.Visible)
         End Using
     End Sub
@@ -69,7 +72,7 @@ Public Class StatistiquesTests
             StandInDatabase.Run(insert, 2, 4, 7, "Écran", 2, New Date(2026, 1, 6))
             window.RadioButton3.Checked = False
             window.RadioButton3.Checked = True
-            Assert.Equal({"2", "7", "2"}, Figures(window))
+            Assert.Equal({"2", "7", "1"}, Figures(window))
         End Using
     End Sub
 
