@@ -4,9 +4,9 @@
 # it keeps gestion_stock in data/ and stops with the program.
 set -e
 cd "$(dirname "$0")"
-dotnet build -v q 004_Gestiondestockinformatique/src > /dev/null
+dotnet build -v q src/Gestiondestockinformatique > /dev/null
 dotnet build -v q stubs/SqlServerStandIn > /dev/null
-exe=004_Gestiondestockinformatique/src/bin/Debug/net48/Gestiondestockinformatique.exe
+exe=src/Gestiondestockinformatique/bin/Debug/net48/Gestiondestockinformatique.exe
 port=$(sed -n 's/.*Data Source=127\.0\.0\.1,\([0-9]*\).*/\1/p' "$exe.config")
 if ! (exec 3<> "/dev/tcp/127.0.0.1/$port") 2> /dev/null; then
     mono stubs/SqlServerStandIn/bin/Debug/net48/SqlServerStandIn.exe data "$exe" &
